@@ -40,4 +40,14 @@ Namespace My
             End Get
         End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        Friend ReadOnly Property Settings() As Global.wirematch.My.MySettings
+            Get
+                Return Global.wirematch.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
